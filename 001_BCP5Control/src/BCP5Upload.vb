@@ -11,6 +11,9 @@ Public Class BCP5Upload
     Private mSyncUpHostTime As Boolean
     Private mIsRawDataUploaded As Boolean
     Private Const ACK As String = Chr(6)
+    Private Const STX As String = Chr(2)
+    Private Const ETX As String = Chr(3)
+    Private Const CR As String = Chr(13)
     Private mUploadRecords As StringBuilder
     Private mRE As Long = 0
     Private mI As Long = 0
@@ -136,7 +139,7 @@ Public Class BCP5Upload
         Try
             SerialPort1.Write(mOC)
             Dim TC As Integer = My.Computer.Clock.TickCount
-            Do While SerialPort1.BytesToRead <= 4
+            Do While SerialPort1.BytesToRead <= 0
                 Application.DoEvents()
                 If My.Computer.Clock.TickCount - TC > 5000 Then
                     Return False
@@ -190,7 +193,7 @@ Public Class BCP5Upload
             SerialPort1.Write(MSG)
 
             Dim TC As Integer = My.Computer.Clock.TickCount
-            Do While SerialPort1.BytesToRead() <= 4
+            Do While SerialPort1.BytesToRead() <= 0
                 Application.DoEvents()
                 If My.Computer.Clock.TickCount - TC > 5000 Then
                     Return False
@@ -229,7 +232,7 @@ Public Class BCP5Upload
             SerialPort1.Write(pCMD)
 
             Dim TC As Integer = My.Computer.Clock.TickCount
-            Do While SerialPort1.BytesToRead() <= 4
+            Do While SerialPort1.BytesToRead() <= 0
                 Application.DoEvents()
                 If My.Computer.Clock.TickCount - TC > 3000 Then
                     Return False
@@ -238,7 +241,7 @@ Public Class BCP5Upload
 
             CMD = SerialPort1.ReadExisting().ToString
             If CMD = ACK Then
-                mPassword = NewPassword
+                mPassword = Pwd
                 Return True
             Else
                 Return False
@@ -449,7 +452,7 @@ Err:
             SerialPort1.Write(pCMD)
 
             TC = My.Computer.Clock.TickCount
-            Do While SerialPort1.BytesToRead() <= 4
+            Do While SerialPort1.BytesToRead() <= 0
                 Application.DoEvents()
                 If My.Computer.Clock.TickCount - TC > 3000 Then
                     RaiseEvent CommunicationError()
