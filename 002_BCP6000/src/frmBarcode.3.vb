@@ -101,7 +101,7 @@ Partial Public Class frmBarcode
     Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
         nModified = True
         M(3) = IIf(CheckBox30.Checked, M(3) Or &H10, M(3) And &HEF)
-        M(30) = IIf(CheckBox29.Checked, M(30) Or &H2, M(30) And &HFE)
+        M(30) = IIf(CheckBox29.Checked, M(30) Or &H1, M(30) And &HFE)
         ' Bits 4 and 5 of M(29) form one field. And binds tighter than Or, so the field is cleared
         ' with &HCF before the new value is Or'ed in. For example, &HFF gives &HCF Or &H10 = &HDF.
         If RadioButton12.Checked = True Then
@@ -291,9 +291,13 @@ Partial Public Class frmBarcode
         M(12) = IIf(CheckBox46.Checked, M(12) Or &H80, M(12) And &H7F)
         ' CheckBox42 is inverted: ticked clears bit 6.
         M(12) = IIf(CheckBox42.Checked, M(12) And &HBF, M(12) Or &H40)
-        ' Bit 1 of M(11) is cleared on either branch. Only bit 3 of M(13) depends on the choice.
+        ' RadioButton23 is kept in bit 1 of M(11), RadioButton22 in bit 3 of M(13), and
+        ' RadioButton21 clears both, as RefreshMe reads them.
         If RadioButton21.Checked = True Then
             M(11) = M(11) And &HFD
+            M(13) = M(13) And &HF7
+        ElseIf RadioButton23.Checked = True Then
+            M(11) = M(11) Or &H2
             M(13) = M(13) And &HF7
         Else
             M(11) = M(11) And &HFD
