@@ -165,7 +165,7 @@ Public Class BCP5Upload
             Try
                 mOpen = False
                 SerialPort1.Close()
-                ProgressBar1.Value = 100
+                ProgressBar1.Value = ProgressBar1.Maximum
                 ProgressBar1.Refresh()
             Catch ex As Exception
                 RaiseEvent CommunicationError()

@@ -79,8 +79,9 @@ Public Class BCP5UploadTests
     Public Sub UploadConvertsRecordsAndSkipsDeletedOnes()
         Using line As New DeviceLine(Data)
             Dim u As BCP5Upload = Opened(line, "1234")
-            Dim completed As Integer = 0
+            Dim completed As Integer = 0, errors As Integer = 0
             AddHandler u.UploadComplete, Sub() completed += 1
+            AddHandler u.CommunicationError, Sub() errors += 1
             u.ShowMachineID = True
             u.ShowRTC = True
             Assert.True(u.ConvertRawData())
@@ -93,6 +94,8 @@ Public Class BCP5UploadTests
             Assert.True(u.ConvertRawData())
             Assert.Equal("2 record(s) received" & vbCrLf & vbCrLf & "ABC123" & vbCrLf & "XYZ,9" & vbCrLf, u.UploadRecords)
             u.Close()
+            Assert.False(u.isOpen)
+            Assert.Equal(0, errors)
         End Using
     End Sub
 
