@@ -1,15 +1,26 @@
 #!/usr/bin/env bash
-# Builds everything and runs all tests under Mono, on a virtual screen (xvfb).
+# Builds everything and runs all tests under Mono, on a virtual screen (Xvfb).
 set -euo pipefail
 cd "$(dirname "$0")"
 gcc -shared -fPIC -o stubs/ptyshim/ptyshim.so stubs/ptyshim/ptyshim.c -ldl
-runner=~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe
+packages=$(dotnet nuget locals global-packages --list | sed "s/^global-packages: //")
+runner="$packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
 status=0
 for t in 001_BCP5Control/tests/BCP5Control.Tests 002_BCP6000/tests/BCP6000.Tests; do
   dotnet build "$t.vbproj" -nologo -v q
 done
+# One virtual screen for all tests; Xvfb writes its display number once it is ready.
+ready=$(mktemp) log=$(mktemp)
+Xvfb -displayfd 3 -screen 0 1024x768x24 -nolisten tcp 3>"$ready" 2>/dev/null &
+xvfb=$!
+trap 'kill $xvfb; rm -f "$ready" "$log"' EXIT
+until [ -s "$ready" ]; do sleep 0.1; done
+export DISPLAY=":$(cat "$ready")"
 for t in 001_BCP5Control/tests/BCP5Control.Tests 002_BCP6000/tests/BCP6000.Tests; do
   dll="$(dirname "$t")/bin/Debug/net48/$(basename "$t").dll"
-  xvfb-run -a env LD_PRELOAD="$PWD/stubs/ptyshim/ptyshim.so" mono "$runner" "$dll" || status=1
+  LD_PRELOAD="$PWD/stubs/ptyshim/ptyshim.so" mono "$runner" "$dll" | tee -a "$log" || status=1
 done
+# The runners' summary lines ("Total: 10, Errors: 0, Failed: 0, Skipped: 0") added up.
+sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\), Skipped: \([0-9]*\).*/\1 \2 \3 \4/p' "$log" |
+  awk '{t += $1; f += $2 + $3; s += $4} END {printf "%d passed, %d failed, %d skipped\n", t - f - s, f, s}'
 exit $status
