@@ -9,16 +9,19 @@ status=0
 for t in 001_BCP5Control/tests/BCP5Control.Tests 002_BCP6000/tests/BCP6000.Tests; do
   dotnet build "$t.vbproj" -nologo -v q
 done
-# One virtual screen for all tests; Xvfb writes its display number once it is ready.
+# One virtual screen for all tests, kept as it is between the runs (-noreset); Xvfb writes its
+# display number once it listens, and xdpyinfo waits until a client gets through.
 ready=$(mktemp) log=$(mktemp)
-Xvfb -displayfd 3 -screen 0 1024x768x24 -nolisten tcp 3>"$ready" 2>/dev/null &
+Xvfb -displayfd 3 -noreset -screen 0 1024x768x24 -nolisten tcp 3>"$ready" 2>/dev/null &
 xvfb=$!
 trap 'kill $xvfb; rm -f "$ready" "$log"' EXIT
 until [ -s "$ready" ]; do sleep 0.1; done
 export DISPLAY=":$(cat "$ready")"
+until xdpyinfo >/dev/null 2>&1; do sleep 0.1; done
 for t in 001_BCP5Control/tests/BCP5Control.Tests 002_BCP6000/tests/BCP6000.Tests; do
   dll="$(dirname "$t")/bin/Debug/net48/$(basename "$t").dll"
-  LD_PRELOAD="$PWD/stubs/ptyshim/ptyshim.so" mono "$runner" "$dll" | tee -a "$log" || status=1
+  # Bounded: a runtime that crashes natively can hang in its crash report.
+  LD_PRELOAD="$PWD/stubs/ptyshim/ptyshim.so" timeout -k 10 600 mono "$runner" "$dll" | tee -a "$log" || status=1
 done
 # The runners' summary lines ("Total: 10, Errors: 0, Failed: 0, Skipped: 0") added up.
 sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\), Skipped: \([0-9]*\).*/\1 \2 \3 \4/p' "$log" |

@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports ClassOutlookBarLibrary
 
 ''' <summary>
@@ -17,7 +16,17 @@ Public Class Ui
         mC = 0
         Menu = Forms.frmMenu
         Menu.Show()
+        Settle()
+    End Sub
+
+    ''' <summary>
+    ''' Lets the screen catch up, then finalizes what closed forms left while this thread waits:
+    ''' Mono's libgdiplus can crash when its finalizer frees fonts while this thread makes them.
+    ''' </summary>
+    Public Shared Sub Settle()
         Application.DoEvents()
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
     End Sub
 
     Friend Shared ReadOnly Property Forms As Global.BCP6000.My.MyProject.MyForms
@@ -34,7 +43,7 @@ Public Class Ui
             If icon Is Nothing Then Continue For
             DirectCast(bar.Controls(bar.Controls.IndexOf(panel) - 1), Button).PerformClick()
             icon.PerformClick()
-            Application.DoEvents()
+            Settle()
             Return
         Next
         Throw New ArgumentException("no icon " & caption)
@@ -99,7 +108,7 @@ Public Class Ui
         t.Start()
         Try
             action()
-            Application.DoEvents()
+            Settle()
         Finally
             t.Stop()
             t.Dispose()
@@ -116,6 +125,6 @@ Public Class Ui
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Menu.Close()
-        Application.DoEvents()
+        Settle()
     End Sub
 End Class

@@ -5,8 +5,6 @@
 ' DATAFILE lines: "id=MACHINE1", "password=1234", "clock=yyyy/MM/dd HH:mm:ss" (its clock at start,
 ' else the host's), and one record a line as "yyyy/MM/dd HH:mm:ss,text"; a leading "-" marks the
 ' record deleted. A "W" frame writes the settings bytes it carries to SETTINGSFILE.
-Imports System.Globalization
-Imports System.IO
 
 Module Device
     Const STX As Char = ChrW(2), ETX As Char = ChrW(3), ACK As Char = ChrW(6), NAK As Char = ChrW(21), CR As Char = ChrW(13)
