@@ -142,6 +142,7 @@ Public Class BCP5Upload
             Do While SerialPort1.BytesToRead <= 0
                 Application.DoEvents()
                 If My.Computer.Clock.TickCount - TC > 5000 Then
+                    SerialPort1.Close()
                     Return False
                 End If
             Loop
@@ -152,6 +153,7 @@ Public Class BCP5Upload
                 ProgressBar1.Refresh()
                 Return True
             Else
+                SerialPort1.Close()
                 Return False
             End If
         Catch ex As Exception
@@ -357,13 +359,13 @@ Err:
         mUploadRecords = New StringBuilder
         If Not mIsRawDataUploaded Then
             If Not GetRawData() Then
-                Head = If(mShowMachineID, "Machine ID: " & S.ToString(1, 8) & vbCrLf + vbCrLf, "") _
+                Head = If(mShowMachineID, "Machine ID: " & Mid(S.ToString, 2, 8) & vbCrLf + vbCrLf, "") _
                 & "0 record(s) received" & vbCr & vbLf
-                Return True
+                Return False
             End If
         End If
         If S.Length < 14 Then
-            Head = If(mShowMachineID, "Machine ID: " & S.ToString(1, 8) & vbCrLf + vbCrLf, "") _
+            Head = If(mShowMachineID, "Machine ID: " & Mid(S.ToString, 2, 8) & vbCrLf + vbCrLf, "") _
             & "0 record(s) received" & vbCr & vbLf
             Return True
         End If
@@ -376,7 +378,7 @@ Err:
         ProgressBar1.Maximum = Val(S.ToString(9, 5))
         ProgressBar1.Value = 0
         For mI = 14 To S.Length - 1
-            If mI + 5 > S.Length Then
+            If mI + 5 >= S.Length Then
                 Exit For
             End If
             RTC = DTConvert(Asc(S.Chars(mI)), Asc(S.Chars(mI + 1)), Asc(S.Chars(mI + 2)), Asc(S.Chars(mI + 3)), Asc(S.Chars(mI + 4)), Asc(S.Chars(mI + 5))) & ","
@@ -491,9 +493,9 @@ RxData2:        If My.Computer.Clock.TickCount - TC <= 1000 Then
                 HH = Asc(Mid(NC, 5, 1)) - 16
                 MM = Asc(Mid(NC, 6, 1)) - 16
                 SS = Asc(Mid(NC, 7, 1)) - 16
-                If Y <> Date.Today.Year And _
-                   M = Date.Today.Month And _
-                   D = Date.Today.Day Then
+                If Y <> Date.Today.Year Or _
+                   M <> Date.Today.Month Or _
+                   D <> Date.Today.Day Then
                     Return False
                 End If
                 If HH > 24 Or MM > 60 Or SS > 60 Then

@@ -100,6 +100,19 @@ Public Class BCP5UploadTests
     End Sub
 
     <Fact>
+    Public Sub AnUploadThatGetsNoAnswerFails()
+        Dim line As New DeviceLine(Data)
+        Dim u As BCP5Upload = Opened(line, "1234")
+        line.Dispose()
+        u.ShowMachineID = False
+        Assert.False(u.ConvertRawData())
+        u.ShowMachineID = True
+        Assert.False(u.ConvertRawData())
+        Assert.Equal(0, u.RecordsToGet)
+        u.Close()
+    End Sub
+
+    <Fact>
     Public Sub EraseLeavesNoRecords()
         Using line As New DeviceLine(Data)
             Dim u As BCP5Upload = Opened(line, "1234")
