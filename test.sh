@@ -18,8 +18,8 @@ trap 'kill $xvfb; rm -f "$ready" "$log"' EXIT
 until [ -s "$ready" ]; do sleep 0.1; done
 export DISPLAY=":$(cat "$ready")"
 until xdpyinfo >/dev/null 2>&1; do sleep 0.1; done
-for t in 001_BCP5Control/tests/BCP5Control.Tests 002_BCP6000/tests/BCP6000.Tests; do
-  dll="$(dirname "$t")/bin/Debug/net48/$(basename "$t").dll"
+# BCP6000.Tests is a program too: its Exit tests run it as a child process.
+for dll in 001_BCP5Control/tests/bin/Debug/net48/BCP5Control.Tests.dll 002_BCP6000/tests/bin/Debug/net48/BCP6000.Tests.exe; do
   # Bounded: a runtime that crashes natively can hang in its crash report.
   LD_PRELOAD="$PWD/stubs/ptyshim/ptyshim.so" timeout -k 10 600 mono "$runner" "$dll" | tee -a "$log" || status=1
 done

@@ -112,13 +112,15 @@ Public Class frmMenu
 
     Private Sub PanelEventExit(ByVal sender As Object, ByVal e As EventArgs)
         Dim ll As Boolean
+        Dim answer As MsgBoxResult
 
         ' With nothing modified the program ends at once, without a prompt.
         If Not nModified Then
             End
         End If
         Call CloseFRM()
-        ll = MsgBox("Do you want to save your setting ?(Y/N) ", MsgBoxStyle.Information Or MsgBoxStyle.OkCancel Or MsgBoxStyle.AbortRetryIgnore) = vbYes
+        answer = MsgBox("Do you want to save your setting ?(Y/N) ", MsgBoxStyle.Information Or MsgBoxStyle.OkCancel Or MsgBoxStyle.AbortRetryIgnore)
+        ll = answer = vbYes
         If ll = True Then
             SaveFileDialog1.Filter = "(*.bcp)|*.bcp"
             ll = SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK
@@ -128,12 +130,13 @@ Public Class frmMenu
                 If ll = True Then
                     Call MsgBox("O.K. ", MsgBoxStyle.OkOnly, "Save")
                     nModified = False
+                    End
                 Else
                     Call MsgBox("Data not saved ! ", MsgBoxStyle.Critical, "Save")
                 End If
             End If
-        Else
-            ' Any answer other than Yes ends the program without saving.
+        ElseIf answer = vbNo Then
+            ' No ends the program without saving; Cancel goes back to it.
             Call MsgBox("Data not saved ! ", MsgBoxStyle.Critical, "Save")
             End
         End If

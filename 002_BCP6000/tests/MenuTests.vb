@@ -36,7 +36,7 @@ Public Class FileTests
         Return Path.Combine(dir, name)
     End Function
 
-    Private Shared Sub SelectMode1(ByVal program As Ui)
+    Friend Shared Sub SelectMode1(ByVal program As Ui)
         program.ClickIcon("Job Mode")
         Dim job As frmJob = Ui.Forms.frmJob
         job.RadioButton2.Checked = True
@@ -110,14 +110,29 @@ Public Class FileTests
         Assert.Equal(before, M)
     End Sub
 
-    <Fact>
-    Public Sub ExitAsksToSaveWhenSomethingWasModified()
+    ''' <summary>
+    ''' File > Exit with something modified runs in a child process (ExitHost), as Exit ends the
+    ''' process: Yes saves and ends, No ends without saving, Cancel goes back to the program.
+    ''' </summary>
+    <Theory>
+    <InlineData(True, "Yes", "{0}", "OK")>
+    <InlineData(True, "No", "OK")>
+    <InlineData(False, "Cancel")>
+    Public Sub ExitAsksToSaveWhenSomethingWasModified(ByVal ends As Boolean, ByVal ParamArray answers() As String)
         Dim file As String = TempFile("exit.bcp")
-        Using program As New Ui()
-            SelectMode1(program)
-            Dim shown = Ui.Answering(Sub() program.ClickIcon("Exit"), "Yes", file, "OK")
-            Assert.Equal({"Do you want to save your setting ?(Y/N) ", "O.K. "}, shown)
-            Assert.Equal(M, IO.File.ReadAllBytes(file))
+        Dim host As New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BCP6000.Tests.exe") & """ " &
+            String.Join(" ", answers.Select(Function(a) """" & String.Format(a, file) & """"))) With {
+            .UseShellExecute = False, .RedirectStandardOutput = True}
+        Using child As Process = Process.Start(host)
+            Dim output As String() = child.StandardOutput.ReadToEnd().Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
+            child.WaitForExit()
+            Assert.Equal(If(ends, 0, ExitHost.StillRunning), child.ExitCode)
+            Assert.Equal(answers(0) = "Yes", IO.File.Exists(file))
+            If ends Then
+                If IO.File.Exists(file) Then Assert.Equal(output(0), BitConverter.ToString(IO.File.ReadAllBytes(file)))
+            Else
+                Assert.Equal({"Do you want to save your setting ?(Y/N) ", "True"}, output.Skip(1))
+            End If
         End Using
     End Sub
 
