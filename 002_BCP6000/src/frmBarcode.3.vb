@@ -384,6 +384,7 @@ Partial Public Class frmBarcode
     Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button25.Click
         If MsgBox("Current settings will be changed to factory default. Are you sure ?(Y/N) ", MsgBoxStyle.YesNo + MsgBoxStyle.Information) = MsgBoxResult.Yes Then
             CheckBox54.Enabled = True
+            CheckBox54.Checked = False
         End If
     End Sub
 
@@ -394,9 +395,8 @@ Partial Public Class frmBarcode
     Private Sub Button28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button28.Click
         If CheckBox55.Checked = True Then
             ' The "&H" prefix makes Val read the text as hexadecimal, so "1B" gives 27. Val stops
-            ' at the first character it cannot read, and an empty box gives 0. A value outside 0
-            ' to FF makes CByte throw OverflowException. The slots written before it keep their
-            ' new values, and the ones after it are not written.
+            ' at the first character it cannot read, and an empty box gives 0. Each box takes at
+            ' most two characters, so the value stays within 0 to FF for CByte.
             M(67) = CByte(Val("&H" & TextBox9.Text))
         Else
             M(67) = 0

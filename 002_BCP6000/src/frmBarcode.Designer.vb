@@ -1713,6 +1713,7 @@ Partial Class frmBarcode
         Me.TextBox21.Enabled = False
         Me.TextBox21.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TextBox21.Location = New System.Drawing.Point(409, 309)
+        Me.TextBox21.MaxLength = 2
         Me.TextBox21.Name = "TextBox21"
         Me.TextBox21.Size = New System.Drawing.Size(59, 21)
         Me.TextBox21.TabIndex = 65
@@ -1753,6 +1754,7 @@ Partial Class frmBarcode
         Me.TextBox22.Enabled = False
         Me.TextBox22.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TextBox22.Location = New System.Drawing.Point(228, 309)
+        Me.TextBox22.MaxLength = 2
         Me.TextBox22.Name = "TextBox22"
         Me.TextBox22.Size = New System.Drawing.Size(59, 21)
         Me.TextBox22.TabIndex = 61
@@ -1793,6 +1795,7 @@ Partial Class frmBarcode
         Me.TextBox23.Enabled = False
         Me.TextBox23.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TextBox23.Location = New System.Drawing.Point(48, 309)
+        Me.TextBox23.MaxLength = 2
         Me.TextBox23.Name = "TextBox23"
         Me.TextBox23.Size = New System.Drawing.Size(59, 21)
         Me.TextBox23.TabIndex = 57
@@ -1833,6 +1836,7 @@ Partial Class frmBarcode
         Me.TextBox18.Enabled = False
         Me.TextBox18.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TextBox18.Location = New System.Drawing.Point(409, 243)
+        Me.TextBox18.MaxLength = 2
         Me.TextBox18.Name = "TextBox18"
         Me.TextBox18.Size = New System.Drawing.Size(59, 21)
         Me.TextBox18.TabIndex = 53
@@ -1873,6 +1877,7 @@ Partial Class frmBarcode
         Me.TextBox19.Enabled = False
         Me.TextBox19.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TextBox19.Location = New System.Drawing.Point(228, 243)
+        Me.TextBox19.MaxLength = 2
         Me.TextBox19.Name = "TextBox19"
         Me.TextBox19.Size = New System.Drawing.Size(59, 21)
         Me.TextBox19.TabIndex = 49
@@ -1913,6 +1918,7 @@ Partial Class frmBarcode
         Me.TextBox20.Enabled = False
         Me.TextBox20.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TextBox20.Location = New System.Drawing.Point(48, 243)
+        Me.TextBox20.MaxLength = 2
         Me.TextBox20.Name = "TextBox20"
         Me.TextBox20.Size = New System.Drawing.Size(59, 21)
         Me.TextBox20.TabIndex = 45
@@ -1953,6 +1959,7 @@ Partial Class frmBarcode
         Me.TextBox15.Enabled = False
         Me.TextBox15.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TextBox15.Location = New System.Drawing.Point(409, 179)
+        Me.TextBox15.MaxLength = 2
         Me.TextBox15.Name = "TextBox15"
         Me.TextBox15.Size = New System.Drawing.Size(59, 21)
         Me.TextBox15.TabIndex = 41
@@ -2034,6 +2041,7 @@ Partial Class frmBarcode
         Me.TextBox17.Enabled = False
         Me.TextBox17.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TextBox17.Location = New System.Drawing.Point(48, 179)
+        Me.TextBox17.MaxLength = 2
         Me.TextBox17.Name = "TextBox17"
         Me.TextBox17.Size = New System.Drawing.Size(59, 21)
         Me.TextBox17.TabIndex = 33
@@ -2074,6 +2082,7 @@ Partial Class frmBarcode
         Me.TextBox12.Enabled = False
         Me.TextBox12.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TextBox12.Location = New System.Drawing.Point(409, 113)
+        Me.TextBox12.MaxLength = 2
         Me.TextBox12.Name = "TextBox12"
         Me.TextBox12.Size = New System.Drawing.Size(59, 21)
         Me.TextBox12.TabIndex = 29
@@ -2114,6 +2123,7 @@ Partial Class frmBarcode
         Me.TextBox13.Enabled = False
         Me.TextBox13.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TextBox13.Location = New System.Drawing.Point(228, 113)
+        Me.TextBox13.MaxLength = 2
         Me.TextBox13.Name = "TextBox13"
         Me.TextBox13.Size = New System.Drawing.Size(59, 21)
         Me.TextBox13.TabIndex = 25
@@ -2154,6 +2164,7 @@ Partial Class frmBarcode
         Me.TextBox14.Enabled = False
         Me.TextBox14.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TextBox14.Location = New System.Drawing.Point(48, 113)
+        Me.TextBox14.MaxLength = 2
         Me.TextBox14.Name = "TextBox14"
         Me.TextBox14.Size = New System.Drawing.Size(59, 21)
         Me.TextBox14.TabIndex = 21
@@ -2194,6 +2205,7 @@ Partial Class frmBarcode
         Me.TextBox11.Enabled = False
         Me.TextBox11.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TextBox11.Location = New System.Drawing.Point(409, 43)
+        Me.TextBox11.MaxLength = 2
         Me.TextBox11.Name = "TextBox11"
         Me.TextBox11.Size = New System.Drawing.Size(59, 21)
         Me.TextBox11.TabIndex = 17
@@ -2234,6 +2246,7 @@ Partial Class frmBarcode
         Me.TextBox10.Enabled = False
         Me.TextBox10.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TextBox10.Location = New System.Drawing.Point(228, 43)
+        Me.TextBox10.MaxLength = 2
         Me.TextBox10.Name = "TextBox10"
         Me.TextBox10.Size = New System.Drawing.Size(59, 21)
         Me.TextBox10.TabIndex = 13
@@ -2274,6 +2287,7 @@ Partial Class frmBarcode
         Me.TextBox9.Enabled = False
         Me.TextBox9.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TextBox9.Location = New System.Drawing.Point(48, 43)
+        Me.TextBox9.MaxLength = 2
         Me.TextBox9.Name = "TextBox9"
         Me.TextBox9.Size = New System.Drawing.Size(59, 21)
         Me.TextBox9.TabIndex = 9

@@ -17,9 +17,9 @@ Partial Public Class frmBarcode
         CheckBox6.Checked = IIf((M(2) And 2) = 2, True, False)
         CheckBox7.Checked = IIf((M(7) And 2) = 2, True, False)
         CheckBox8.Checked = IIf((M(7) And 1) = 1, True, False)
-        ' When bit 4 is set, this only unchecks RadioButton1. No other button in its group is
-        ' checked here.
+        ' Bit 4 clear checks RadioButton1, set checks its partner RadioButton2.
         RadioButton1.Checked = IIf((M(7) And 4) = 0, True, False)
+        RadioButton2.Checked = IIf((M(7) And 4) = 4, True, False)
         ' Each byte is padded to two hex digits, so M(16)=10 and M(17)=255 give "0AFF". TextBox2
         ' repeats these digits and adds M(18).
         TextBox1.Text = IIf(M(16) < 16, "0", "") + Hex(M(16)) + IIf(M(17) < 16, "0", "") + Hex(M(17))
@@ -31,6 +31,7 @@ Partial Public Class frmBarcode
         CheckBox11.Checked = IIf((M(7) And 8) = 8, True, False)
         CheckBox14.Checked = IIf((M(4) And 4) = 4, True, False)
         RadioButton4.Checked = IIf((M(7) And 32) = 0, True, False)
+        RadioButton3.Checked = IIf((M(7) And 32) = 32, True, False)
         TextBox4.Text = IIf(M(19) < 16, "0", "") + Hex(M(19)) + IIf(M(20) < 16, "0", "") + Hex(M(20))
         TextBox3.Text = IIf(M(19) < 16, "0", "") + Hex(M(19)) + IIf(M(20) < 16, "0", "") + Hex(M(20)) + IIf(M(21) < 16, "0", "") + Hex(M(21))
 
@@ -39,6 +40,7 @@ Partial Public Class frmBarcode
         CheckBox16.Checked = IIf((M(7) And 128) = 128, True, False)
         CheckBox15.Checked = IIf((M(7) And 64) = 64, True, False)
         RadioButton6.Checked = IIf((M(8) And 1) = 0, True, False)
+        RadioButton5.Checked = IIf((M(8) And 1) = 1, True, False)
         TextBox6.Text = IIf(M(22) < 16, "0", "") + Hex(M(22)) + IIf(M(23) < 16, "0", "") + Hex(M(23))
         TextBox5.Text = IIf(M(22) < 16, "0", "") + Hex(M(22)) + IIf(M(23) < 16, "0", "") + Hex(M(23)) + IIf(M(24) < 16, "0", "") + Hex(M(24))
 
@@ -47,6 +49,7 @@ Partial Public Class frmBarcode
         CheckBox19.Checked = IIf((M(8) And 4) = 4, True, False)
         CheckBox18.Checked = IIf((M(8) And 2) = 2, True, False)
         RadioButton8.Checked = IIf((M(8) And 8) = 0, True, False)
+        RadioButton7.Checked = IIf((M(8) And 8) = 8, True, False)
         TextBox8.Text = IIf(M(25) < 16, "0", "") + Hex(M(25)) + IIf(M(26) < 16, "0", "") + Hex(M(26))
         TextBox7.Text = IIf(M(25) < 16, "0", "") + Hex(M(25)) + IIf(M(26) < 16, "0", "") + Hex(M(26)) + IIf(M(27) < 16, "0", "") + Hex(M(27))
 
@@ -59,6 +62,7 @@ Partial Public Class frmBarcode
         ' UPC-EAN&
         CheckBox26.Checked = IIf((M(3) And 8) = 8, True, False)
         RadioButton9.Checked = IIf((M(6) And 1) = 1, True, False)
+        RadioButton10.Checked = IIf((M(6) And 1) = 0, True, False)
         CheckBox25.Checked = IIf((M(6) And 2) = 2, True, False)
         CheckBox24.Checked = IIf((M(30) And 4) = 4, True, False)
 

@@ -46,6 +46,10 @@ Public Class BarcodeTests
             Ui.Click(f.Button9, "Yes")
             Assert.False(f.CheckBox28.Checked)
             Assert.True(f.CheckBox27.Checked)
+            f = OnTab(program, "tbISBN")
+            f.CheckBox54.Checked = True
+            Ui.Click(f.Button25, "Yes")
+            Assert.False(f.CheckBox54.Checked)
             Assert.Equal(before, M)
         End Using
     End Sub
@@ -82,6 +86,14 @@ Public Class BarcodeTests
         End Using
     End Sub
 
+    ' Types the text into the box one character at a time, as the keyboard does (WM_CHAR).
+    Private Shared Sub TypeInto(ByVal box As TextBox, ByVal text As String)
+        Dim wndProc As MethodInfo = GetType(TextBox).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance)
+        For Each c As Char In text
+            wndProc.Invoke(box, {Message.Create(box.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)})
+        Next
+    End Sub
+
     <Fact>
     Public Sub CodeIDApplyWritesTickedFieldsAndZeroesTheOthers()
         Using program As New Ui()
@@ -90,7 +102,7 @@ Public Class BarcodeTests
             Assert.Equal("55", f.TextBox14.Text)
             f.CheckBox60.Checked = False
             f.CheckBox55.Checked = True
-            f.TextBox9.Text = "1B"
+            TypeInto(f.TextBox9, "1B0")
             f.CheckBox67.Checked = True
             f.TextBox21.Text = "7F"
             Ui.Click(f.Button28, "OK")
