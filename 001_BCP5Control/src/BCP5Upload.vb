@@ -33,7 +33,7 @@ Public Class BCP5Upload
         mPassword = ""
     End Sub
 
-    Private Sub UserControl1_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
+    Private Sub BCP5Upload_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
         ProgressBar1.Top = 0
         ProgressBar1.Left = 0
         ProgressBar1.Size = Me.Size
@@ -146,7 +146,7 @@ Public Class BCP5Upload
                     Return False
                 End If
             Loop
-            mOC = SerialPort1.ReadExisting.ToString
+            mOC = SerialPort1.ReadExisting
             If mOC = ACK Then
                 mOpen = True
                 ProgressBar1.Value = 0
@@ -181,9 +181,6 @@ Public Class BCP5Upload
         Dim MSG As String
         Dim CMD As Long
         If Not mOpen Then
-            Exit Function
-        End If
-        If Not mOpen Then
             Return False
         End If
         MSG = STX & IIf(mPassword = "", "        ", mPassword) & "E" & CR
@@ -202,7 +199,7 @@ Public Class BCP5Upload
                 End If
             Loop
 
-            MSG = SerialPort1.ReadExisting.ToString
+            MSG = SerialPort1.ReadExisting
 
             If MSG = ACK Then
                 mRecordsToGet = 0
@@ -241,7 +238,7 @@ Public Class BCP5Upload
                 End If
             Loop
 
-            CMD = SerialPort1.ReadExisting().ToString
+            CMD = SerialPort1.ReadExisting()
             If CMD = ACK Then
                 mPassword = Pwd
                 Return True
@@ -312,9 +309,7 @@ Public Class BCP5Upload
                 ChkSum = ChkSum + Asc(Mid(NewPwd, ix, 1))
             Next
             If Pwdlen < 8 Then
-                Dim tempix As Integer
-                tempix = 8 - Pwdlen
-                For ix = 1 To tempix
+                For ix = 1 To 8 - Pwdlen
                     ChkSum = (ChkSum + 32) And 127
                     NewPwd = NewPwd & " "
                 Next
@@ -354,7 +349,7 @@ Err:
             Return False
         End If
         Dim RTC As String
-        Dim i1, i2, i3 As Boolean
+        Dim afterPercent, afterComma, deleted As Boolean
         mRecordsToGet = 0
         mUploadRecords = New StringBuilder
         If Not mIsRawDataUploaded Then
@@ -372,9 +367,9 @@ Err:
         Head = IIf(mShowMachineID, "Machine ID: " & S.ToString(1, 8) & vbCrLf + vbCrLf, "")
         mRE = 0
         mI = 14
-        i1 = False
-        i2 = False
-        i3 = False
+        afterPercent = False
+        afterComma = False
+        deleted = False
         ProgressBar1.Maximum = Val(S.ToString(9, 5))
         ProgressBar1.Value = 0
         For mI = 14 To S.Length - 1
@@ -384,9 +379,9 @@ Err:
             RTC = DTConvert(Asc(S.Chars(mI)), Asc(S.Chars(mI + 1)), Asc(S.Chars(mI + 2)), Asc(S.Chars(mI + 3)), Asc(S.Chars(mI + 4)), Asc(S.Chars(mI + 5))) & ","
             mI = mI + 6
             While (mI < S.Length)
-                If i1 Then
+                If afterPercent Then
                     If S.Chars(mI) = Chr(0) Then
-                        i3 = True
+                        deleted = True
                         mRE = mRE + 1
                     Else
                         If mShowRTC Then
@@ -396,30 +391,30 @@ Err:
                         End If
                         ProgressBar1.Value = IIf(ProgressBar1.Value < ProgressBar1.Maximum, ProgressBar1.Value + 1, ProgressBar1.Value)
                     End If
-                ElseIf i2 Then
-                    If S.Chars(mI) = Chr(13) Then
-                        If Not i3 Then
+                ElseIf afterComma Then
+                    If S.Chars(mI) = CR Then
+                        If Not deleted Then
                             mUploadRecords.Append(vbCrLf)
                         End If
-                        i1 = False
-                        i2 = False
-                        i3 = False
+                        afterPercent = False
+                        afterComma = False
+                        deleted = False
                         Exit While
                     Else
-                        If Not i3 Then
+                        If Not deleted Then
                             mUploadRecords.Append("," & S.Chars(mI))
                         End If
                     End If
 
                 Else
-                    If Not i3 Then
+                    If Not deleted Then
                         If Not (S.Chars(mI) = "%" Or S.Chars(mI) = ",") Then
                             mUploadRecords.Append(S.Chars(mI))
                         End If
                     End If
                 End If
-                i1 = IIf(S.Chars(mI) = "%", True, False)
-                i2 = IIf(S.Chars(mI) = ",", True, False)
+                afterPercent = IIf(S.Chars(mI) = "%", True, False)
+                afterComma = IIf(S.Chars(mI) = ",", True, False)
                 mI = mI + 1
             End While
         Next
@@ -438,11 +433,8 @@ Err:
         Dim RC As Long
         Dim pCMD, DT As String
         Dim NC As String
-        pCMD = ""
-        NC = ""
-        DT = ""
-        DT = DT & Chr(Today.Year - 2000 + 16) & Chr(Today.Month + 16) & _
-            Chr(Today.Date.Day + 16)
+        DT = Chr(Today.Year - 2000 + 16) & Chr(Today.Month + 16) & _
+            Chr(Today.Day + 16)
         DT = DT & Chr(Date.Now.Hour + 16) & Chr(Date.Now.Minute + 16) & Chr(Date.Now.Second + 16)
         pCMD = IIf(mPassword = "", "        ", mPassword) & _
            "T" & DT & CR
