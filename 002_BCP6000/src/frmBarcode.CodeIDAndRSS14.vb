@@ -8,7 +8,7 @@ Partial Public Class frmBarcode
     Private Sub ButtonX_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button48.Click, Button47.Click, Button51.Click, Button50.Click, Button49.Click, Button53.Click, Button52.Click, Button59.Click, Button58.Click, Button57.Click, Button56.Click, Button55.Click, Button54.Click, Button46.Click, Button45.Click
         ' The two digits after "Button" pick the field, so "Button45" gives "45". Every handled
         ' button name must be exactly "Button" plus two digits.
-        Dim mI As String = sender.name.ToString.Substring(6, 2)
+        Dim buttonNo As String = sender.Name.Substring(6, 2)
         ' Cleared first so a value left over from an earlier keypad entry is not applied if
         ' nothing new is entered.
         mKeyC = ""
@@ -17,89 +17,89 @@ Partial Public Class frmBarcode
         sfrmPad.ShowDialog()
         ' An empty result means no entry, and the existing Code ID is kept.
         If mKeyC <> "" Then
-            Select Case mI
+            Select Case buttonNo
                 Case "45"
                     ' The text box is numbered 36 below its button (Button45 to TextBox9). Keypad
                     ' input longer than two characters is cut, so "ABC" becomes "AB".
                     TextBox9.Text = IIf(mKeyC.Length > 2, mKeyC.Substring(0, 2), mKeyC)
                     ' The new value is written before the check, and CompareText skips this same
                     ' field. On a duplicate the field is left empty and focused.
-                    If CompareText(mI, TextBox9.Text) = True Then MsgBox("Code ID may not duplicate !! ", MsgBoxStyle.Exclamation) : TextBox9.Text = "" : TextBox9.Focus()
+                    If CompareText(buttonNo, TextBox9.Text) = True Then MsgBox("Code ID may not duplicate !! ", MsgBoxStyle.Exclamation) : TextBox9.Text = "" : TextBox9.Focus()
                 Case "50"
                     TextBox14.Text = IIf(mKeyC.Length > 2, mKeyC.Substring(0, 2), mKeyC)
-                    If CompareText(mI, TextBox14.Text) = True Then MsgBox("Code ID may not duplicate !! ", MsgBoxStyle.Exclamation) : TextBox14.Text = "" : TextBox14.Focus()
+                    If CompareText(buttonNo, TextBox14.Text) = True Then MsgBox("Code ID may not duplicate !! ", MsgBoxStyle.Exclamation) : TextBox14.Text = "" : TextBox14.Focus()
                 Case "53"
                     TextBox17.Text = IIf(mKeyC.Length > 2, mKeyC.Substring(0, 2), mKeyC)
-                    If CompareText(mI, TextBox17.Text) = True Then MsgBox("Code ID may not duplicate !! ", MsgBoxStyle.Exclamation) : TextBox17.Text = "" : TextBox17.Focus()
+                    If CompareText(buttonNo, TextBox17.Text) = True Then MsgBox("Code ID may not duplicate !! ", MsgBoxStyle.Exclamation) : TextBox17.Text = "" : TextBox17.Focus()
                 Case "56"
                     TextBox20.Text = IIf(mKeyC.Length > 2, mKeyC.Substring(0, 2), mKeyC)
-                    If CompareText(mI, TextBox20.Text) = True Then MsgBox("Code ID may not duplicate !! ", MsgBoxStyle.Exclamation) : TextBox20.Text = "" : TextBox20.Focus()
+                    If CompareText(buttonNo, TextBox20.Text) = True Then MsgBox("Code ID may not duplicate !! ", MsgBoxStyle.Exclamation) : TextBox20.Text = "" : TextBox20.Focus()
                 Case "59"
                     TextBox23.Text = IIf(mKeyC.Length > 2, mKeyC.Substring(0, 2), mKeyC)
-                    If CompareText(mI, TextBox23.Text) = True Then MsgBox("Code ID may not duplicate !! ", MsgBoxStyle.Exclamation) : TextBox23.Text = "" : TextBox23.Focus()
+                    If CompareText(buttonNo, TextBox23.Text) = True Then MsgBox("Code ID may not duplicate !! ", MsgBoxStyle.Exclamation) : TextBox23.Text = "" : TextBox23.Focus()
 
                 Case "46"
                     TextBox10.Text = IIf(mKeyC.Length > 2, mKeyC.Substring(0, 2), mKeyC)
-                    If CompareText(mI, TextBox10.Text) = True Then MsgBox("Code ID may not duplicate !! ", MsgBoxStyle.Exclamation) : TextBox10.Text = "" : TextBox10.Focus()
+                    If CompareText(buttonNo, TextBox10.Text) = True Then MsgBox("Code ID may not duplicate !! ", MsgBoxStyle.Exclamation) : TextBox10.Text = "" : TextBox10.Focus()
                 Case "49"
                     TextBox13.Text = IIf(mKeyC.Length > 2, mKeyC.Substring(0, 2), mKeyC)
-                    If CompareText(mI, TextBox13.Text) = True Then MsgBox("Code ID may not duplicate !! ", MsgBoxStyle.Exclamation) : TextBox13.Text = "" : TextBox13.Focus()
+                    If CompareText(buttonNo, TextBox13.Text) = True Then MsgBox("Code ID may not duplicate !! ", MsgBoxStyle.Exclamation) : TextBox13.Text = "" : TextBox13.Focus()
                 Case "52"
                     TextBox16.Text = IIf(mKeyC.Length > 2, mKeyC.Substring(0, 2), mKeyC)
-                    If CompareText(mI, TextBox16.Text) = True Then MsgBox("Code ID may not duplicate !! ", MsgBoxStyle.Exclamation) : TextBox16.Text = "" : TextBox16.Focus()
+                    If CompareText(buttonNo, TextBox16.Text) = True Then MsgBox("Code ID may not duplicate !! ", MsgBoxStyle.Exclamation) : TextBox16.Text = "" : TextBox16.Focus()
                 Case "55"
                     TextBox19.Text = IIf(mKeyC.Length > 2, mKeyC.Substring(0, 2), mKeyC)
-                    If CompareText(mI, TextBox19.Text) = True Then MsgBox("Code ID may not duplicate !! ", MsgBoxStyle.Exclamation) : TextBox19.Text = "" : TextBox19.Focus()
+                    If CompareText(buttonNo, TextBox19.Text) = True Then MsgBox("Code ID may not duplicate !! ", MsgBoxStyle.Exclamation) : TextBox19.Text = "" : TextBox19.Focus()
                 Case "58"
                     TextBox22.Text = IIf(mKeyC.Length > 2, mKeyC.Substring(0, 2), mKeyC)
-                    If CompareText(mI, TextBox22.Text) = True Then MsgBox("Code ID may not duplicate !! ", MsgBoxStyle.Exclamation) : TextBox22.Text = "" : TextBox22.Focus()
+                    If CompareText(buttonNo, TextBox22.Text) = True Then MsgBox("Code ID may not duplicate !! ", MsgBoxStyle.Exclamation) : TextBox22.Text = "" : TextBox22.Focus()
 
                 Case "47"
                     TextBox11.Text = IIf(mKeyC.Length > 2, mKeyC.Substring(0, 2), mKeyC)
-                    If CompareText(mI, TextBox11.Text) = True Then MsgBox("Code ID may not duplicate !! ", MsgBoxStyle.Exclamation) : TextBox11.Text = "" : TextBox11.Focus()
+                    If CompareText(buttonNo, TextBox11.Text) = True Then MsgBox("Code ID may not duplicate !! ", MsgBoxStyle.Exclamation) : TextBox11.Text = "" : TextBox11.Focus()
                 Case "48"
                     TextBox12.Text = IIf(mKeyC.Length > 2, mKeyC.Substring(0, 2), mKeyC)
-                    If CompareText(mI, TextBox12.Text) = True Then MsgBox("Code ID may not duplicate !! ", MsgBoxStyle.Exclamation) : TextBox12.Text = "" : TextBox12.Focus()
+                    If CompareText(buttonNo, TextBox12.Text) = True Then MsgBox("Code ID may not duplicate !! ", MsgBoxStyle.Exclamation) : TextBox12.Text = "" : TextBox12.Focus()
                 Case "51"
                     TextBox15.Text = IIf(mKeyC.Length > 2, mKeyC.Substring(0, 2), mKeyC)
-                    If CompareText(mI, TextBox15.Text) = True Then MsgBox("Code ID may not duplicate !! ", MsgBoxStyle.Exclamation) : TextBox15.Text = "" : TextBox15.Focus()
+                    If CompareText(buttonNo, TextBox15.Text) = True Then MsgBox("Code ID may not duplicate !! ", MsgBoxStyle.Exclamation) : TextBox15.Text = "" : TextBox15.Focus()
                 Case "54"
                     TextBox18.Text = IIf(mKeyC.Length > 2, mKeyC.Substring(0, 2), mKeyC)
-                    If CompareText(mI, TextBox18.Text) = True Then MsgBox("Code ID may not duplicate !! ", MsgBoxStyle.Exclamation) : TextBox18.Text = "" : TextBox18.Focus()
+                    If CompareText(buttonNo, TextBox18.Text) = True Then MsgBox("Code ID may not duplicate !! ", MsgBoxStyle.Exclamation) : TextBox18.Text = "" : TextBox18.Focus()
                 Case "57"
                     TextBox21.Text = IIf(mKeyC.Length > 2, mKeyC.Substring(0, 2), mKeyC)
-                    If CompareText(mI, TextBox21.Text) = True Then MsgBox("Code ID may not duplicate !! ", MsgBoxStyle.Exclamation) : TextBox21.Text = "" : TextBox21.Focus()
+                    If CompareText(buttonNo, TextBox21.Text) = True Then MsgBox("Code ID may not duplicate !! ", MsgBoxStyle.Exclamation) : TextBox21.Text = "" : TextBox21.Focus()
             End Select
         End If
     End Sub
     '檢查內容內是否已設定過此 CODE ID
-    Private Function CompareText(ByVal mI As String, ByVal mTxt As String) As Boolean
+    Private Function CompareText(ByVal buttonNo As String, ByVal mTxt As String) As Boolean
         ' True when any of the other fourteen Code ID fields holds the same text. The caller's own
         ' field is skipped by its button number, so its just-written value never matches itself.
         ' Every line runs with no early exit, and any single match makes the result True.
         CompareText = False
-        If mI <> "45" Then If TextBox9.Text = mTxt Then CompareText = True
-        If mI <> "50" Then If TextBox14.Text = mTxt Then CompareText = True
-        If mI <> "53" Then If TextBox17.Text = mTxt Then CompareText = True
-        If mI <> "56" Then If TextBox20.Text = mTxt Then CompareText = True
-        If mI <> "59" Then If TextBox23.Text = mTxt Then CompareText = True
-        If mI <> "46" Then If TextBox10.Text = mTxt Then CompareText = True
-        If mI <> "49" Then If TextBox13.Text = mTxt Then CompareText = True
-        If mI <> "52" Then If TextBox16.Text = mTxt Then CompareText = True
-        If mI <> "55" Then If TextBox19.Text = mTxt Then CompareText = True
-        If mI <> "58" Then If TextBox22.Text = mTxt Then CompareText = True
-        If mI <> "47" Then If TextBox11.Text = mTxt Then CompareText = True
-        If mI <> "48" Then If TextBox12.Text = mTxt Then CompareText = True
-        If mI <> "51" Then If TextBox15.Text = mTxt Then CompareText = True
-        If mI <> "54" Then If TextBox18.Text = mTxt Then CompareText = True
-        If mI <> "57" Then If TextBox21.Text = mTxt Then CompareText = True
+        If buttonNo <> "45" Then If TextBox9.Text = mTxt Then CompareText = True
+        If buttonNo <> "50" Then If TextBox14.Text = mTxt Then CompareText = True
+        If buttonNo <> "53" Then If TextBox17.Text = mTxt Then CompareText = True
+        If buttonNo <> "56" Then If TextBox20.Text = mTxt Then CompareText = True
+        If buttonNo <> "59" Then If TextBox23.Text = mTxt Then CompareText = True
+        If buttonNo <> "46" Then If TextBox10.Text = mTxt Then CompareText = True
+        If buttonNo <> "49" Then If TextBox13.Text = mTxt Then CompareText = True
+        If buttonNo <> "52" Then If TextBox16.Text = mTxt Then CompareText = True
+        If buttonNo <> "55" Then If TextBox19.Text = mTxt Then CompareText = True
+        If buttonNo <> "58" Then If TextBox22.Text = mTxt Then CompareText = True
+        If buttonNo <> "47" Then If TextBox11.Text = mTxt Then CompareText = True
+        If buttonNo <> "48" Then If TextBox12.Text = mTxt Then CompareText = True
+        If buttonNo <> "51" Then If TextBox15.Text = mTxt Then CompareText = True
+        If buttonNo <> "54" Then If TextBox18.Text = mTxt Then CompareText = True
+        If buttonNo <> "57" Then If TextBox21.Text = mTxt Then CompareText = True
     End Function
 
 
     Private Sub CheckBox_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox68.CheckedChanged, CheckBox67.CheckedChanged, CheckBox66.CheckedChanged, CheckBox65.CheckedChanged, CheckBox64.CheckedChanged, CheckBox63.CheckedChanged, CheckBox62.CheckedChanged, CheckBox61.CheckedChanged, CheckBox60.CheckedChanged, CheckBox59.CheckedChanged, CheckBox58.CheckedChanged, CheckBox57.CheckedChanged, CheckBox56.CheckedChanged, CheckBox55.CheckedChanged, CheckBox69.CheckedChanged
         ' "CheckBox" is eight characters, so the name must be exactly ten characters long.
-        Dim mI As String = sender.name.ToString.Substring(8, 2) '取最後二個英數字
-        Select Case mI
+        Dim boxNo As String = sender.Name.Substring(8, 2) '取最後二個英數字
+        Select Case boxNo
             Case "55"
                 ' Each checkbox is numbered 10 above the button it controls (CheckBox55 to
                 ' Button45). Checking it enables that Code ID button and text box, and unchecking

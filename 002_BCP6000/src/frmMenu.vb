@@ -7,14 +7,14 @@ Public Class frmMenu
     ''' </summary>
     Private Sub frmMenu_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim panelFile, panelSetting, panelTransmit, panelUpload As IconPanel
-        Dim obJmode As OutlookBar = New OutlookBar
-        With obJmode
+        Dim outlookBar As OutlookBar = New OutlookBar
+        With outlookBar
             .Location = New Point(0, 0)
             .Size = New Size(161, Me.ClientSize.Height)
             .BorderStyle = BorderStyle.Fixed3D
             .ButtonHeight = 35
 
-            Me.Controls.Add(obJmode)
+            Me.Controls.Add(outlookBar)
             .Initialize()
 
             panelFile = New IconPanel      ' Band 1 (File)
@@ -111,7 +111,7 @@ Public Class frmMenu
     End Sub
 
     Private Sub PanelEventExit(ByVal sender As Object, ByVal e As EventArgs)
-        Dim ll As Boolean
+        Dim ok As Boolean
         Dim answer As MsgBoxResult
 
         ' With nothing modified the program ends at once, without a prompt.
@@ -120,14 +120,14 @@ Public Class frmMenu
         End If
         Call CloseFRM()
         answer = MsgBox("Do you want to save your setting ?(Y/N) ", MsgBoxStyle.Information Or MsgBoxStyle.OkCancel Or MsgBoxStyle.AbortRetryIgnore)
-        ll = answer = vbYes
-        If ll = True Then
+        ok = answer = vbYes
+        If ok = True Then
             SaveFileDialog1.Filter = "(*.bcp)|*.bcp"
-            ll = SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK
-            If ll = True Then
+            ok = SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK
+            If ok = True Then
                 If SaveFileDialog1.FileName = "" Then Exit Sub
-                ll = SaveCurrentVal(SaveFileDialog1.FileName)
-                If ll = True Then
+                ok = SaveCurrentVal(SaveFileDialog1.FileName)
+                If ok = True Then
                     Call MsgBox("O.K. ", MsgBoxStyle.OkOnly, "Save")
                     nModified = False
                     End

@@ -11,7 +11,7 @@ Public Class frmTransmit
         For Each b As Byte In M
             CMD.Append(b.ToString("X2"))
         Next
-        CMD.Append(Chr(13))
+        CMD.Append(vbCr)
         Dim Chksum As Integer = 0
         For Each c As Char In CMD.ToString
             Chksum = Chksum + Asc(c)
